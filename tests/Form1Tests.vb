@@ -12,7 +12,7 @@ Public Class Form1Tests
                 IO.File.WriteAllText(file, sample)
             End Try
             Dim label As Control = ticker.Controls("Label1")
-            Dim separator As String = label.Text.Substring(10, label.Text.IndexOf("Second news") - 10)
+            Dim separator As String = label.Text.Substring("First news".Length, label.Text.IndexOf("Second news") - "First news".Length)
             Assert.NotEqual("", separator.Trim())
             'An empty message would stand between two separators.
             Assert.StartsWith("First news" & separator & "Second news" & separator, label.Text)
